@@ -1,0 +1,90 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Microsoft.Win32
+
+<Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' A test's world: the Steam stand-in of stubs/steam copied to a temporary folder, the registry
+''' (in the temporary HOME that the test command sets) seeded the way stubs/steam-registry.sh seeds
+''' it, and a temporary working directory holding the shipped builds.xml and games.xml.
+''' </summary>
+Public Class Steam
+    Implements IDisposable
+
+    Public ReadOnly Root As String = Path.Combine(Path.GetTempPath(), "ss" & Guid.NewGuid().ToString("N"))
+    Public ReadOnly Install As String = Path.Combine(Root, "steam")
+    Public ReadOnly App As String = Path.Combine(Root, "app")
+
+    Public Sub New(Optional ByVal secondCard As Boolean = False)
+        Dim stubs As String = AppDomain.CurrentDomain.BaseDirectory
+        Do Until Directory.Exists(Path.Combine(stubs, "stubs"))
+            stubs = Path.GetDirectoryName(stubs.TrimEnd("/"c))
+        Loop
+        My.Computer.FileSystem.CopyDirectory(Path.Combine(stubs, "stubs", "steam"), Install)
+        Directory.CreateDirectory(App)
+        For Each name As String In {"builds.xml", "games.xml"}
+            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, name), Path.Combine(App, name))
+        Next
+        Directory.SetCurrentDirectory(App)
+
+        Registry.CurrentUser.DeleteSubKeyTree("Software\Valve", False)
+        Dim steamKey As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\Valve\Steam")
+        steamKey.SetValue("SteamPath", Install)
+        steamKey.SetValue("SourceModInstallPath", Path.Combine(Install, "steamapps", "SourceMods").Replace("/", "\"))
+        For Each id As Integer In {220, 240, 300, 380, 440}
+            steamKey.CreateSubKey("Apps\" & id).SetValue("LaunchOptions", "")
+        Next
+        Card("cstrike", 1554, 4318)
+        If secondCard Then Card("hl2", 38008, 4098)
+    End Sub
+
+    Public Shared Sub Card(ByVal regName As String, ByVal deviceID As Integer, ByVal vendorID As Integer)
+        Dim key As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\Valve\Source\" & regName & "\Settings")
+        key.SetValue("DeviceID", deviceID)
+        key.SetValue("VendorID", vendorID)
+    End Sub
+
+    ''' <summary>A file or folder below the Steam install, by its parts.</summary>
+    Public Function Below(ByVal ParamArray parts() As String) As String
+        Return Path.Combine(Install, Path.Combine(parts))
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Directory.SetCurrentDirectory(Path.GetTempPath())
+        Directory.Delete(Root, True)
+    End Sub
+
+    ''' <summary>
+    ''' Runs job; each modal form that it opens, message box or dialog, is recorded as
+    ''' "caption: message" and handed to respond, which closes it (by default: the OK button).
+    ''' </summary>
+    Public Shared Function Modal(ByVal job As Action, Optional ByVal respond As Action(Of Form) = Nothing) As List(Of String)
+        Dim seen As New List(Of String)
+        Dim handled As New HashSet(Of Form)
+        Using timer As New Timer With {.Interval = 50}
+            AddHandler timer.Tick,
+                Sub()
+                    For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso x.Visible AndAlso handled.Add(x)).ToList()
+                        Dim message As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                        seen.Add(f.Text & ": " & If(message Is Nothing, "", message.GetValue(f)))
+                        If respond Is Nothing Then Click(f, "OK") Else respond(f)
+                    Next
+                End Sub
+            timer.Start()
+            job()
+        End Using
+        Return seen
+    End Function
+
+    ''' <summary>Clicks the button with this text (no access key marks) on a form.</summary>
+    Public Shared Sub Click(ByVal f As Form, ByVal text As String)
+        Dim all As New List(Of Control) From {f}
+        For i As Integer = 0 To Integer.MaxValue
+            If i >= all.Count Then Exit For
+            all.AddRange(all(i).Controls.Cast(Of Control))
+        Next
+        all.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = text).PerformClick()
+    End Sub
+End Class
