@@ -379,7 +379,7 @@ Public Class GameConfigReg
 
 			If regKey.SubKeyCount > 0 Then
 				For Each keyname As String In regKey.GetSubKeyNames
-					Dim subKey = Path & keyname & "\\"
+					Dim subKey = Path.TrimEnd("\"c) & "\" & keyname
 					GetGraphicsCard(subKey)
 				Next
 			End If
