@@ -601,4 +601,34 @@ Partial Public Class MainScreen
         CHECKB_EnableConsoleKey.Checked = True
         CHECKB_EnableDifficulty.Checked = True
     End Sub
+
+    Private Sub TSMI_EnableAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSMI_EnableAll.Click
+        AllEnableButtonsTrue()
+    End Sub
+
+    Private Sub TSMI_DisableAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSMI_DisableAll.Click
+        For Each SettingsPage As GroupBox In New GroupBox() {GBOX_VideoSettingsEnable, GBOX_VideoAdvSettingsEnable, GBOX_AudioSettingsEnable, GBOX_MultiplayerSettingsEnable, GBOX_VoiceSettingsEnable, GBOX_MiscSettingsEnable}
+            SettingsPageEnableButtons(SettingsPage, False)
+        Next
+    End Sub
+
+    Private Sub TSMI_SettingsCheckAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSMI_SettingsCheckAll.Click
+        ' SourceControl is the group box that was right-clicked to open the menu.
+        SettingsPageEnableButtons(CMS_RightClickMenuButtons.SourceControl, True)
+    End Sub
+
+    Private Sub TSMI_SettingsUnCheckAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSMI_SettingsUnCheckAll.Click
+        SettingsPageEnableButtons(CMS_RightClickMenuButtons.SourceControl, False)
+    End Sub
+
+    Private Sub SettingsPageEnableButtons(ByVal SettingsPage As Control, ByVal Checked As Boolean)
+        For Each EnableButton As Control In SettingsPage.Controls
+            If TypeOf EnableButton Is CheckBox Then CType(EnableButton, CheckBox).Checked = Checked
+        Next
+    End Sub
+
+    Private Sub TSMI_DeleteSauceConfigFiles_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSMI_DeleteSauceConfigFiles.Click
+        Dim ConfigFiles As New GameConfigFile
+        ConfigFiles.RemoveSauceFiles(config.ChangeInstallPath)
+    End Sub
 End Class

@@ -2,6 +2,7 @@ Imports System.IO
 Imports System.Reflection
 Imports System.Windows.Forms
 Imports Microsoft.Win32
+Imports SourceSettings
 
 <Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -51,7 +52,20 @@ Public Class Steam
         Return Path.Combine(Install, Path.Combine(parts))
     End Function
 
+    ''' <summary>The main window as the program starts it: the default instance, shown so that its Load runs.</summary>
+    Public Function Main() As MainScreen
+        Dim form As MainScreen = SourceSettings.My.Forms.MainScreen
+        Modal(AddressOf form.Show)
+        Return form
+    End Function
+
+    ''' <summary>A value that the program keeps in config.xml.</summary>
+    Public Shared Function Setting(ByVal name As String) As String
+        Return XDocument.Load("config.xml").Descendants(name).Single().Value
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
+        SourceSettings.My.Forms.MainScreen = Nothing
         Directory.SetCurrentDirectory(Path.GetTempPath())
         Directory.Delete(Root, True)
     End Sub
@@ -77,6 +91,13 @@ Public Class Steam
         End Using
         Return seen
     End Function
+
+    ''' <summary>Right-clicks a control: hands it the context menu message that a right-click sends.</summary>
+    Public Shared Sub RightClick(ByVal target As Control)
+        Dim at As Drawing.Point = target.PointToScreen(New Drawing.Point(5, 5))
+        Dim args() As Object = {Message.Create(target.Handle, &H7B, target.Handle, New IntPtr(at.Y << 16 Or at.X))}
+        GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, args)
+    End Sub
 
     ''' <summary>Clicks the button with this text (no access key marks) on a form.</summary>
     Public Shared Sub Click(ByVal f As Form, ByVal text As String)
