@@ -354,9 +354,9 @@ Public Class GameConfigFile
                 End If
                 ' The spray uses only the preset's enable flag, with no Build check.
                 If (Not preset.ChangeSpray.Equals("") And preset.ChangeEnableSpray) Then
-                    Dim array As String() = preset.ChangeSpray.Split(New Char() {"\"c})
-                    ' Keeps the file name after the last backslash. text2 swaps "vtf" for
-                    ' "vmt", e.g. "tag.vtf" becomes "tag.vmt".
+                    Dim array As String() = preset.ChangeSpray.Split(New Char() {"\"c, "/"c})
+                    ' Keeps the file name after the last backslash or slash. text2 swaps "vtf"
+                    ' for "vmt", e.g. "tag.vtf" becomes "tag.vmt".
                     Dim text As String = array(array.Length - 1)
                     Dim text2 As String = text.Replace("vtf", "vmt")
                     ' Files are copied only when the source path does not contain the game

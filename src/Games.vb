@@ -131,7 +131,7 @@ Public Class Games
 					' Is folder a game or does it contain multiple games
 					Dim gameModFolders() As String = Directory.GetDirectories(folder)
 					For Each gameFolder As String In gameModFolders
-						Dim folders As String() = gameFolder.Split("\"c)
+						Dim folders As String() = gameFolder.Split("\"c, "/"c)
 						Dim gfolder As String = ""
 						Dim name As String = ""
 						Dim regname As String = ""
@@ -155,7 +155,7 @@ Public Class Games
 								For Each subFolder As String In directories
 									' Is gameInfo.txt in subFolder of gameFolder?
 									If File.Exists(subFolder & "\gameinfo.txt") Then
-										Dim newFolderNames() As String = subFolder.Split("\"c)
+										Dim newFolderNames() As String = subFolder.Split("\"c, "/"c)
 										gfolder = subFolder
 										gameDirectory = newFolderNames(newFolderNames.Length - 2)
 										name = StrConv(newFolderNames(newFolderNames.Length - 2), VbStrConv.ProperCase)
@@ -209,7 +209,7 @@ Public Class Games
 
 			For Each folder As String In steamAppsFolders
 				If File.Exists(folder & "\gameinfo.txt") Then
-					Dim folderNames() As String = folder.Split("\"c)
+					Dim folderNames() As String = folder.Split("\"c, "/"c)
 
 					Dim name As String = folderNames(folderNames.Length - 1)
 					Dim gameDirectory As String = folderNames(folderNames.Length - 1)

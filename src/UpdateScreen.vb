@@ -35,7 +35,7 @@ Public Class UpdateScreen
             If Directory.Contains("common") Or Directory.Contains("media") Or Directory.Contains("SourceMods") Or Directory.Contains("sdk") Then
 
             Else
-                Dim name As String() = Directory.Split("\"c)
+                Dim name As String() = Directory.Split("\"c, "/"c)
                 ' The profile name is the last path segment in proper case.
                 CB_ProfileSelect.Items.Add(StrConv(name(name.Length - 1), VbStrConv.ProperCase))
             End If

@@ -179,7 +179,7 @@ Public Class Config
 					' CompareMethod.Text makes the match ignore case. For example,
 					' "C:\Games\Steam\Steam.exe" gives index 15, and Left keeps the first 14
 					' characters, "C:\Games\Steam".
-					Dim index As Integer = InStr(browse.FileName, "\steam.exe", CompareMethod.Text)
+					Dim index As Integer = InStr(browse.FileName.Replace("/", "\"), "\steam.exe", CompareMethod.Text)
 					installPath = Left(browse.FileName, index - 1)
 					WriteValueToFile("InstallPath", installPath)
 				Else
