@@ -1,4 +1,6 @@
 Imports System.IO
+Imports System.Windows.Forms
+Imports Microsoft.Win32
 Imports SourceSettings
 Imports Xunit
 
@@ -13,6 +15,21 @@ Public Class PathTests
             Assert.Equal({"synergy", "Synergy", "synergy"}, {folderGame.ChangeFolder, folderGame.ChangeName, folderGame.ChangeRegName})
             Dim modGame As Game = games.Single(Function(g) g.ChangeModification)
             Assert.Equal({"mymod", "My Mod", "mymod"}, {modGame.ChangeFolder, modGame.ChangeName, modGame.ChangeRegName})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ASteamExePickedByHandGivesItsFolder()
+        Using steam As New Steam()
+            Registry.CurrentUser.OpenSubKey("Software\Valve\Steam", True).DeleteValue("SteamPath")
+            Dim config As Config = Nothing
+            Steam.Modal(Sub() config = New Config(),
+                        Sub(f)
+                            Steam.All(f).OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = Path.Combine(steam.Install, "Steam.exe")
+                            Steam.Click(f, "Open")
+                        End Sub)
+            Assert.Equal(steam.Install, config.ChangeInstallPath)
+            Assert.Equal(steam.Install, Steam.Setting("InstallPath"))
         End Using
     End Sub
 

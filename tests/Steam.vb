@@ -101,11 +101,17 @@ Public Class Steam
 
     ''' <summary>Clicks the button with this text (no access key marks) on a form.</summary>
     Public Shared Sub Click(ByVal f As Form, ByVal text As String)
-        Dim all As New List(Of Control) From {f}
-        For i As Integer = 0 To Integer.MaxValue
-            If i >= all.Count Then Exit For
-            all.AddRange(all(i).Controls.Cast(Of Control))
-        Next
-        all.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = text).PerformClick()
+        All(f).OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = text).PerformClick()
     End Sub
+
+    ''' <summary>A form and every control on it.</summary>
+    Public Shared Function All(ByVal f As Form) As List(Of Control)
+        Dim controls As New List(Of Control) From {f}
+        Dim i As Integer = 0
+        Do While i < controls.Count
+            controls.AddRange(controls(i).Controls.Cast(Of Control))
+            i += 1
+        Loop
+        Return controls
+    End Function
 End Class
