@@ -205,13 +205,13 @@ Partial Public Class MainScreen
             Preset = CB_SavePreset.SelectedItem
             Preset.DeletePresetFromFile()
 
-            CB_SavePreset.Items.Remove(Preset)
-
             If CB_SavePreset.SelectedIndex = config.ChangeLastPreset Then
                 config.ChangeLastPreset = -1
                 config.WriteValueToFile("LastPreset", "-1")
                 CB_SavePreset_Empty()
             End If
+
+            CB_SavePreset.Items.Remove(Preset)
 
         Else
             MessageBox.Show("Can't delete unsaved preset.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, 0, False)
@@ -223,6 +223,8 @@ Partial Public Class MainScreen
 
         ' Numeric boxes throw when a value lies outside their Minimum and Maximum, and combo boxes
         ' throw when an index lies past their items. Stored presets must stay inside those ranges.
+        ' Under Mono, removing the selected preset raises this event with nothing selected.
+        If CB_SavePreset.SelectedIndex = -1 Then Exit Sub
         Dim Preset As Preset = CB_SavePreset.SelectedItem
 
         CB_Resolution.Text = ""
