@@ -63,16 +63,7 @@ Public Class PathTests
             Dim form = steam.Main()
             form.CLB_Games.SelectedIndex = 0
             form.TB_Spray.Text = spray
-            Dim profiles As String() = Nothing
-            Steam.Modal(AddressOf form.BTN_ApplySettingsForSelected.PerformClick,
-                        Sub(f)
-                            Dim update = CType(f, UpdateScreen)
-                            profiles = update.CB_ProfileSelect.Items.Cast(Of String).ToArray()
-                            update.CB_ProfileSelect.SelectedItem = "Player"
-                            update.BTN_Ok.PerformClick()
-                            update.Close()
-                        End Sub)
-            Assert.Equal({"All Profiles on this computer", "Player"}, profiles)
+            Assert.Equal({"All Profiles on this computer", "Player"}, Steam.Apply(form.BTN_ApplySettingsForSelected, "Player"))
             Dim game As String = steam.Below("steamapps", "Player", "counter-strike source", "cstrike")
             Assert.True(File.Exists(Path.Combine(game, "materials", "VGUI", "logos", "tag.vtf")))
             Assert.Contains("cl_logofile" & vbTab & vbTab & """materials/vgui/logos/tag.vtf""", File.ReadAllText(Path.Combine(game, "cfg", "sauce.cfg")))

@@ -92,6 +92,23 @@ Public Class Steam
         Return seen
     End Function
 
+    ''' <summary>
+    ''' Clicks an apply button; in the update dialog that it opens, picks the profile (when one is
+    ''' named), runs the update and closes the dialog. Returns the profiles that the dialog listed.
+    ''' </summary>
+    Public Shared Function Apply(ByVal button As Button, Optional ByVal profile As String = Nothing) As String()
+        Dim profiles As String() = Nothing
+        Modal(AddressOf button.PerformClick,
+              Sub(f)
+                  Dim update = CType(f, UpdateScreen)
+                  profiles = update.CB_ProfileSelect.Items.Cast(Of String).ToArray()
+                  If profile IsNot Nothing Then update.CB_ProfileSelect.SelectedItem = profile
+                  update.BTN_Ok.PerformClick()
+                  update.Close()
+              End Sub)
+        Return profiles
+    End Function
+
     ''' <summary>Right-clicks a control: hands it the context menu message that a right-click sends.</summary>
     Public Shared Sub RightClick(ByVal target As Control)
         Dim at As Drawing.Point = target.PointToScreen(New Drawing.Point(5, 5))
