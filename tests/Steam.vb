@@ -64,6 +64,13 @@ Public Class Steam
         Return XDocument.Load("config.xml").Descendants(name).Single().Value
     End Function
 
+    ''' <summary>Changes a value in config.xml, as a stored setting for the next start.</summary>
+    Public Shared Sub Store(ByVal name As String, ByVal value As String)
+        Dim config As XDocument = XDocument.Load("config.xml")
+        config.Descendants(name).Single().Value = value
+        config.Save("config.xml")
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         SourceSettings.My.Forms.MainScreen = Nothing
         Directory.SetCurrentDirectory(Path.GetTempPath())
