@@ -62,10 +62,10 @@ Public Class GameListTests
                 File.Delete(gcf)
             Next
             Directory.Delete(steam.Below("steamapps", "SourceMods"), True)
-            ' The program then ends (Application.Exit), which also ends the message loop of the
-            ' thread that runs it: a thread of its own.
+            ' The program then ends (Application.Exit): it runs as the program does, as the main
+            ' window of a thread of its own.
             Dim seen As List(Of String) = Nothing
-            Dim start As New Threading.Thread(Sub() seen = Steam.Modal(AddressOf SourceSettings.My.Forms.MainScreen.Show))
+            Dim start As New Threading.Thread(Sub() seen = Steam.Modal(Sub() Application.Run(SourceSettings.My.Forms.MainScreen)))
             start.Start()
             start.Join()
             Assert.Equal({"Fatal Error: No installed or downloaded Source games found. Download atleast one game."}, seen)
