@@ -41,8 +41,7 @@ Public Class GameListTests
             form.TSMI_RunGame.PerformClick()
             Dim runs As String() = Launched(steam, 2)
             Assert.Equal("-applaunch 220", runs(0))
-            Assert.StartsWith("-applaunch 218 -game ", runs(1))
-            Assert.EndsWith("\SteamApps\SourceMods\mymod", runs(1))
+            Assert.Equal("-applaunch 218 -game " & steam.Install.Replace("/", "\") & "\SteamApps\SourceMods\mymod", runs(1))
 
             form.TSMI_SearchInFolders.PerformClick()
             Assert.Contains("[EP1] Synergy", listed())
