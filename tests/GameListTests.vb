@@ -37,6 +37,7 @@ Public Class GameListTests
 
             RightClick(form, "Half-Life 2")
             form.TSMI_RunGame.PerformClick()
+            Launched(steam, 1)
             RightClick(form, "My Mod")
             form.TSMI_RunGame.PerformClick()
             Dim runs As String() = Launched(steam, 2)
