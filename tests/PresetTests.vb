@@ -47,6 +47,14 @@ Public Class PresetTests
             form.CB_Model.SelectedIndex = 0
             form.TSMI_NewPreset.PerformClick()
             Assert.Equal({"", "1"}, {form.CB_SavePreset.Text, CStr(form.CB_Model.SelectedIndex)})
+
+            Dim document As XDocument = XDocument.Load("presets.xml")
+            document.Root.Add(<preset><Name>Old</Name><ModelDetail>x</ModelDetail></preset>)
+            document.Save("presets.xml")
+            form.CB_SavePreset.Text = "Mid"
+            form.BTN_SavePreset.PerformClick()
+            Assert.Equal({"Low 1", "Old x", "Mid 1"}, Stored())
+            Assert.Equal({"Low", "Mid"}, listed())
         End Using
     End Sub
 End Class
