@@ -289,12 +289,12 @@ Public Class GameConfigReg
 					Select Case preset.ChangeBackground
 						Case False
 							If launchOptions.Contains("-console") Then
-								launchOptions = launchOptions.Replace(" -console", "")
+								launchOptions = System.Text.RegularExpressions.Regex.Replace(launchOptions, "(^| )-console", "")
 							End If
 						Case True
 							If Not launchOptions.Contains("-console") Then
 								' Appended with a leading space, so the removal above, which
-								' matches " -console", finds it again.
+								' matches "-console" at the start or after a space, finds it again.
 								launchOptions += " -console"
 							End If
 						Case Else
@@ -308,7 +308,7 @@ Public Class GameConfigReg
 					Select Case preset.ChangeNoVid
 						Case False
 							If launchOptions.Contains("-novid") Then
-								launchOptions = launchOptions.Replace(" -novid", "")
+								launchOptions = System.Text.RegularExpressions.Regex.Replace(launchOptions, "(^| )-novid", "")
 							End If
 						Case True
 							If Not launchOptions.Contains("-novid") Then

@@ -35,13 +35,15 @@ Public Class ApplyTests
             form.CHECKB_EnableFPSMax.Checked = False
             form.TB_CustomConfig.Text = Path.Combine(steam.Root, "mine.cfg")
             File.WriteAllText(form.TB_CustomConfig.Text, "bind x y")
+            Dim launch = Function(id As Integer) Registry.CurrentUser.OpenSubKey("Software\Valve\Steam\Apps\" & id, True)
+            launch(220).SetValue("LaunchOptions", "-console")
             Steam.Apply(form.BTN_ApplySettingsForAll)
 
             Dim cstrike As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\Valve\Source\cstrike\Settings")
             Assert.Equal(New Object() {90, 0, 1920, 1080, "2.100000", Nothing}, {"DXLevel_V1", "mat_picmip", "ScreenWidth", "ScreenHeight", "ScreenMonitorGamma", "MotionBlur"}.Select(Function(v) cstrike.GetValue(v)))
             Dim tf As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\Valve\Source\tf\Settings")
             Assert.Equal(New Object() {-1, 1}, {tf.GetValue("mat_picmip"), tf.GetValue("MotionBlur")})
-            Assert.Equal(" -novid -windowed", Registry.CurrentUser.OpenSubKey("Software\Valve\Steam\Apps\240").GetValue("LaunchOptions"))
+            Assert.Equal({" -novid -windowed", " -novid -windowed"}, {launch(240).GetValue("LaunchOptions"), launch(220).GetValue("LaunchOptions")})
 
             Dim cfg = Function(game As String, code As String) steam.Below("steamapps", "Player", game, code, "cfg")
             Dim sauce As String = File.ReadAllText(Path.Combine(cfg("counter-strike source", "cstrike"), "sauce.cfg"))
@@ -53,7 +55,10 @@ Public Class ApplyTests
             Assert.True(File.Exists(steam.Below("steamapps", "SourceMods", "mymod", "cfg", "sauce.cfg")))
 
             form.CLB_Games.SelectedIndex = 0
+            launch(240).SetValue("LaunchOptions", "-novid -windowed")
+            form.CHECKB_NoVid.Checked = False
             Steam.Apply(form.BTN_ApplySettingsForSelected, "Player")
+            Assert.Equal(" -windowed", launch(240).GetValue("LaunchOptions"))
             Dim autoexec As String = File.ReadAllText(Path.Combine(cfg("counter-strike source", "cstrike"), "autoexec.cfg"))
             Assert.Equal(1, Regex.Matches(autoexec, "exec sauce.cfg").Count)
             Assert.Contains("bind ""F5"" ""jpeg""", autoexec)
