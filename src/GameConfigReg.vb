@@ -48,6 +48,7 @@ Public Class GameConfigReg
 		Try
 			Dim RegKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Valve\Steam", False)
 			folder = CType(RegKey.GetValue("SteamPath", ""), String)
+			RegKey.Close()
 			folder = folder.Replace("/", "\")
 		Catch ex As Exception
 		End Try
@@ -60,10 +61,10 @@ Public Class GameConfigReg
 	''' existing value is left as it is.
 	''' </summary>
 	Public Function UpdateGame(ByVal Game As Game, ByVal Build As Build, ByVal preset As Preset, ByVal deviceID As Integer, ByVal vendorID As Integer) As Boolean
-		Dim SteamRegKey As Microsoft.Win32.RegistryKey
-		Dim RegKey As Microsoft.Win32.RegistryKey
+		Dim SteamRegKey As Microsoft.Win32.RegistryKey = Nothing
+		Dim RegKey As Microsoft.Win32.RegistryKey = Nothing
 		Dim SMFolder As String
-		Dim SMRegKey As Microsoft.Win32.RegistryKey
+		Dim SMRegKey As Microsoft.Win32.RegistryKey = Nothing
 		Dim resolutions() As String
 		Dim screenHeight As Integer
 		Dim screenWidth As Integer
@@ -78,20 +79,22 @@ Public Class GameConfigReg
 			' game key is Source\<RegName>\Settings, while a mod key puts the whole
 			' SourceModInstallPath value into the path.
 			If Not Game.ChangeModification Then
-				Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Valve\Source\" & Game.ChangeRegName & "\Settings")
+				Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Valve\Source\" & Game.ChangeRegName & "\Settings").Close()
 				RegKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Valve\Source\" & Game.ChangeRegName & "\Settings", True)
 				' For an Integer, Nothing is 0, so a game with app ID 0 keeps the Apps parent key
 				' opened above.
 				If Not Game.ChangeAppId = Nothing Then
+					SteamRegKey?.Close()
 					SteamRegKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Valve\Steam\Apps\" & Game.ChangeAppId.ToString, True)
 				End If
 			Else
 				SMRegKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Valve\Steam", False)
 				SMFolder = CType(SMRegKey.GetValue("SourceModInstallPath", ""), String)
-				Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Valve\Source\" & SMFolder & "\" & Game.ChangeFolder & "\Settings")
+				Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Valve\Source\" & SMFolder & "\" & Game.ChangeFolder & "\Settings").Close()
 				RegKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Valve\Source\" & SMFolder & "\" & Game.ChangeFolder & "\Settings", True)
 				If Not Game.ChangeAppId = Nothing Then
 					' Mod entries are named "<source build>_<name>", for example "220_mymod".
+					SteamRegKey?.Close()
 					SteamRegKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Valve\Steam\Apps\" & Game.ChangeSourceBuild.ToString & "_" & Game.ChangeName, True)
 				End If
 			End If
@@ -349,6 +352,10 @@ Public Class GameConfigReg
 			End If
 		Catch ex As Exception
 			result = False
+		Finally
+			RegKey?.Close()
+			SteamRegKey?.Close()
+			SMRegKey?.Close()
 		End Try
 		Return result
 	End Function
@@ -383,6 +390,7 @@ Public Class GameConfigReg
 					GetGraphicsCard(subKey)
 				Next
 			End If
+			regKey.Close()
 		Catch ex As Exception
 		End Try
 	End Sub
