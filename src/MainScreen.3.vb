@@ -223,7 +223,7 @@ Partial Public Class MainScreen
 
         ' Numeric boxes throw when a value lies outside their Minimum and Maximum, and combo boxes
         ' throw when an index lies past their items. Stored presets must stay inside those ranges.
-        ' Under Mono, removing the selected preset raises this event with nothing selected.
+        ' Removing the selected preset or clearing the list raises this event with nothing selected.
         If CB_SavePreset.SelectedIndex = -1 Then Exit Sub
         Dim Preset As Preset = CB_SavePreset.SelectedItem
 
