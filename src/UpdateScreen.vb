@@ -30,9 +30,10 @@ Public Class UpdateScreen
         End If
         CB_ProfileSelect.SelectedIndex = CB_ProfileSelect.Items.Add("All Profiles on this computer")
         For Each Directory As String In System.IO.Directory.GetDirectories(installpath + "\steamapps")
-            ' Contains tests the full path, so a folder is skipped if any part of its path holds
-            ' one of these words.
-            If Directory.Contains("common") Or Directory.Contains("media") Or Directory.Contains("SourceMods") Or Directory.Contains("sdk") Then
+            ' Contains tests the folder's own name, so a folder is skipped if its name holds one of
+            ' these words.
+            Dim folderName As String = System.IO.Path.GetFileName(Directory)
+            If folderName.Contains("common") Or folderName.Contains("media") Or folderName.Contains("SourceMods") Or folderName.Contains("sdk") Then
 
             Else
                 Dim name As String() = Directory.Split("\"c, "/"c)
@@ -104,9 +105,11 @@ Public Class UpdateScreen
         ' This text must match the entry added in the constructor exactly, or "all profiles" would
         ' be treated as a profile name.
         If CB_ProfileSelect.SelectedItem.Equals("All Profiles on this computer") Then
+            ' True only when there is a profile and every profile's update succeeds.
+            result = CB_ProfileSelect.Items.Count > 1
             For Each name As String In CB_ProfileSelect.Items
                 If name <> "All Profiles on this computer" Then
-                    result = configs.UpdateGame(game, correctbuild, preset, name, installpath)
+                    result = configs.UpdateGame(game, correctbuild, preset, name, installpath) And result
                 End If
             Next
         Else
