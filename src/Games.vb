@@ -75,8 +75,8 @@ Public Class Games
 				Dim xmldoc As New XmlDocument
 				xmldoc.Load(FILENAME)
 
-				' A missing steamapps folder also throws and ends up in the handler below.
-				Dim gcfFiles() = Directory.GetFiles(installPath & "\steamapps", "*.gcf")
+				' A missing steamapps folder holds no .gcf files, so no game is found here.
+				Dim gcfFiles() = If(Directory.Exists(installPath & "\steamapps"), Directory.GetFiles(installPath & "\steamapps", "*.gcf"), New String() {})
 
 				Dim id As Integer
 				Dim name As String
@@ -125,8 +125,9 @@ Public Class Games
 			Dim steamAppsFolders() = Directory.GetDirectories(steamAppsPath)
 
 			For Each folder As String In steamAppsFolders
-				' Names are matched as case-sensitive substrings of the full path.
-				If Not (folder.Contains("common") Or folder.Contains("media") Or folder.Contains("SourceMods") Or folder.Contains("sdk")) Then
+				' Names are matched as case-sensitive substrings of the folder's own name.
+				Dim folderName As String = Path.GetFileName(folder)
+				If Not (folderName.Contains("common") Or folderName.Contains("media") Or folderName.Contains("SourceMods") Or folderName.Contains("sdk")) Then
 
 					' Is folder a game or does it contain multiple games
 					Dim gameModFolders() As String = Directory.GetDirectories(folder)
@@ -171,8 +172,7 @@ Public Class Games
 
 						' Actually add game
 						If Not gfolder = "" Then
-							' A steamappid line without digits throws, and the outer handler then
-							' ends the rest of the folder scan.
+							' A steamappid line without digits keeps the default source build.
 							Dim reader As New StreamReader(gfolder & "\gameinfo.txt")
 
 							While reader.Peek <> -1
@@ -184,9 +184,10 @@ Public Class Games
 								ElseIf line.ToLower.Contains("steamappid") Then
 									Dim regexMatch As Match
 									regexMatch = Regex.Match(line.Trim, "\d+")
-									sb = Integer.Parse(regexMatch.Value)
+									If regexMatch.Success Then sb = Integer.Parse(regexMatch.Value)
 								End If
 							End While
+							reader.Close()
 
 							' Folder games get app ID 0, and regname is also passed as the code.
 							gameList.Add(New Game(0, name, regname, regname, gameDirectory, "", mp, sb, False))
@@ -226,7 +227,7 @@ Public Class Games
 						Dim line As String = reader.ReadLine()
 						If line.ToLower.Contains("steamappid") Then
 							regexMatch = Regex.Match(line.Trim, "\d+")
-							sb = Integer.Parse(regexMatch.Value)
+							If regexMatch.Success Then sb = Integer.Parse(regexMatch.Value)
 						ElseIf line.ToLower.Trim.StartsWith("game") And line.ToLower.Trim.Contains("""") Then
 							regexMatch = Regex.Match(line.Trim, """.*""")
 							name = regexMatch.Value
@@ -235,6 +236,7 @@ Public Class Games
 							mp = True
 						End If
 					End While
+					reader.Close()
 
 					gameList.Add(New Game(0, name, "", regname, gameDirectory, "", mp, sb, True))
 				End If
