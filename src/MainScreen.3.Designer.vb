@@ -1,4 +1,0 @@
-Partial Class MainScreen
-    Inherits System.Windows.Forms.Form
-
-End Class
