@@ -5,19 +5,19 @@ Imports System.Threading
 Public Class GameConfigFile
     Public Sub RemoveSauceFiles(ByVal installpath As String)
         Try
-            Dim s As String = installpath & "\steamapps"
-            For Each s2 As String In Directory.GetDirectories(s)
+            Dim steamAppsPath As String = installpath & "\steamapps"
+            For Each profileFolder As String In Directory.GetDirectories(steamAppsPath)
                 ' Contains tests the folder's own name, so a name holding "common" or "sdk"
                 ' skips the folder. The check is case-sensitive. Only installpath\steamapps is
                 ' scanned, while UpdateGame's mod branch writes under the SourceModInstallPath
                 ' registry value instead.
-                Dim s2Name As String = Path.GetFileName(s2)
-                If (Not s2Name.Contains("common") And Not s2Name.Contains("media") And Not s2Name.Contains("SourceMods") And Not s2Name.Contains("sdk")) Then
-                    For Each s3 As String In Directory.GetDirectories(s2)
+                Dim profileName As String = Path.GetFileName(profileFolder)
+                If (Not profileName.Contains("common") And Not profileName.Contains("media") And Not profileName.Contains("SourceMods") And Not profileName.Contains("sdk")) Then
+                    For Each gameFolder As String In Directory.GetDirectories(profileFolder)
                         ' Game folders sit two levels below a profile folder, as in
-                        ' steamapps\<profile>\<s3>\<game>. This matches the path UpdateGame
+                        ' steamapps\<profile>\<gameFolder>\<game>. This matches the path UpdateGame
                         ' builds from profileFolder, ChangeFolder and ChangeCode.
-                        For Each gameDirectory As String In Directory.GetDirectories(s3)
+                        For Each gameDirectory As String In Directory.GetDirectories(gameFolder)
                             If File.Exists(gameDirectory & "\cfg\sauce.cfg") Then
                                 File.Delete(gameDirectory & "\cfg\sauce.cfg")
                             End If
@@ -42,33 +42,33 @@ Public Class GameConfigFile
                                 End If
                             End If
                         Next gameDirectory
-                        ' The s3 level itself is cleaned the same way as the game folders
+                        ' The gameFolder level itself is cleaned the same way as the game folders
                         ' beneath it.
-                        If File.Exists(s3 & "\cfg\sauce.cfg") Then
-                            File.Delete(s3 & "\cfg\sauce.cfg")
+                        If File.Exists(gameFolder & "\cfg\sauce.cfg") Then
+                            File.Delete(gameFolder & "\cfg\sauce.cfg")
                         End If
-                        If File.Exists(s3 & "\cfg\sauce_custom.cfg") Then
-                            File.Delete(s3 & "\cfg\sauce_custom.cfg")
+                        If File.Exists(gameFolder & "\cfg\sauce_custom.cfg") Then
+                            File.Delete(gameFolder & "\cfg\sauce_custom.cfg")
                         End If
-                        If File.Exists(s3 & "\cfg\autoexec.cfg") Then
-                            Dim streamReader2 As StreamReader = New StreamReader(s3 & "\cfg\autoexec.cfg")
-                            Dim text2 As String = streamReader2.ReadToEnd()
-                            streamReader2.Close()
-                            streamReader2.Dispose()
-                            If text2.Contains("exec sauce.cfg") Then
-                                Dim value2 As String = text2.Replace("exec sauce.cfg", "")
-                                Dim streamWriter2 As StreamWriter = New StreamWriter(s3 & "\cfg\autoexec.cfg", False)
-                                streamWriter2.Write(value2)
-                                streamWriter2.Close()
-                                streamWriter2.Dispose()
+                        If File.Exists(gameFolder & "\cfg\autoexec.cfg") Then
+                            Dim streamReader As StreamReader = New StreamReader(gameFolder & "\cfg\autoexec.cfg")
+                            Dim text As String = streamReader.ReadToEnd()
+                            streamReader.Close()
+                            streamReader.Dispose()
+                            If text.Contains("exec sauce.cfg") Then
+                                Dim value As String = text.Replace("exec sauce.cfg", "")
+                                Dim streamWriter As StreamWriter = New StreamWriter(gameFolder & "\cfg\autoexec.cfg", False)
+                                streamWriter.Write(value)
+                                streamWriter.Close()
+                                streamWriter.Dispose()
                             End If
                         End If
-                    Next s3
+                    Next gameFolder
                 End If
-            Next s2
+            Next profileFolder
         Catch ex As Exception
             MessageBox.Show("Something went wrong removing sauce.cfg and sauce_custom.cfg files." & vbCrLf & "VB Returns: " & ex.Message, "Error",
-                            MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, CType(0, MessageBoxOptions), False)
+                            MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, 0, False)
             Exit Sub
         End Try
         MessageBox.Show("Removed all Sauce.cfg and Sauce_custom.cfg files in game directories.", "Finished deleting", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
@@ -79,8 +79,8 @@ Public Class GameConfigFile
     ''' any exception without showing a message.
     ''' </summary>
     Public Function UpdateGame(ByVal Game As Game, ByVal Build As Build, ByVal preset As Preset, ByVal profileFolder As String, ByVal installpath As String) As Boolean
-        Dim flag2 As Boolean = True
-        Dim str As String = installpath & "\steamapps\"
+        Dim result As Boolean = True
+        Dim gamePath As String = installpath & "\steamapps\"
         Dim streamWriter As StreamWriter = Nothing
         Try
             ' Non-mod games go to steamapps\<profileFolder>\<ChangeFolder>\<ChangeCode>. Mods
@@ -88,16 +88,16 @@ Public Class GameConfigFile
             ' absent, OpenSubKey returns Nothing and the GetValue call throws, which makes the
             ' function return False.
             If Not Game.ChangeModification Then
-                str = installpath & "\steamapps" & "\" & profileFolder & "\" & Game.ChangeFolder & "\" & Game.ChangeCode
-                Directory.CreateDirectory(str & "\cfg\")
+                gamePath = installpath & "\steamapps" & "\" & profileFolder & "\" & Game.ChangeFolder & "\" & Game.ChangeCode
+                Directory.CreateDirectory(gamePath & "\cfg\")
             Else
                 Dim registryKey As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\Valve\Steam", False)
-                Dim str2 As String = CStr(registryKey.GetValue("SourceModInstallPath", ""))
-                str = str2 & "\" & Game.ChangeFolder
-                Directory.CreateDirectory(str & "\cfg\")
+                Dim sourceModInstallPath As String = CStr(registryKey.GetValue("SourceModInstallPath", ""))
+                gamePath = sourceModInstallPath & "\" & Game.ChangeFolder
+                Directory.CreateDirectory(gamePath & "\cfg\")
             End If
             ' Append is False, so each run replaces the whole previous sauce.cfg.
-            streamWriter = New StreamWriter(str & "\cfg\sauce.cfg", False)
+            streamWriter = New StreamWriter(gamePath & "\cfg\sauce.cfg", False)
             streamWriter.WriteLine("echo")
             streamWriter.WriteLine("echo" & vbTab & vbTab & vbTab & "!..Sauce.cfg generated by Source Sauce. Created by Pim Voorbeeld..!")
             streamWriter.WriteLine("echo")
@@ -118,12 +118,12 @@ Public Class GameConfigFile
             If (Build.ChangeGameVolume And preset.ChangeEnableGameVolume) Then
                 ' Slider values are tenths, e.g. 7 becomes 0.7. The culture's decimal
                 ' separator is swapped for "." so a comma culture writes "0.7", not "0,7".
-                Dim num As Double = preset.ChangeGameVolume / 10.0
-                streamWriter.WriteLine("volume" & vbTab & vbTab & vbTab & num.ToString.Replace(Thread.CurrentThread.CurrentCulture.NumberFormat.NumberDecimalSeparator, "."))
+                Dim gameVolume As Double = preset.ChangeGameVolume / 10.0
+                streamWriter.WriteLine("volume" & vbTab & vbTab & vbTab & gameVolume.ToString.Replace(Thread.CurrentThread.CurrentCulture.NumberFormat.NumberDecimalSeparator, "."))
             End If
             If (Build.ChangeMusicVolume And preset.ChangeEnableMusicVolume) Then
-                Dim num2 As Double = preset.ChangeMusicVolume / 10.0
-                streamWriter.WriteLine("snd_musicvolume" & vbTab & vbTab & num2.ToString.Replace(Thread.CurrentThread.CurrentCulture.NumberFormat.NumberDecimalSeparator, "."))
+                Dim musicVolume As Double = preset.ChangeMusicVolume / 10.0
+                streamWriter.WriteLine("snd_musicvolume" & vbTab & vbTab & musicVolume.ToString.Replace(Thread.CurrentThread.CurrentCulture.NumberFormat.NumberDecimalSeparator, "."))
             End If
             If (Build.ChangeSpeakers And preset.ChangeEnableSpeakers) Then
                 ' Maps the list index to a speaker count: 0→0, 1→2, 2→4, 3→5, 4→7. Any other
@@ -131,22 +131,16 @@ Public Class GameConfigFile
                 Select Case preset.ChangeSpeakers
                     Case 0
                         streamWriter.WriteLine("snd_surround_speakers" & vbTab & "0")
-                        Exit Select
                     Case 1
                         streamWriter.WriteLine("snd_surround_speakers" & vbTab & "2")
-                        Exit Select
                     Case 2
                         streamWriter.WriteLine("snd_surround_speakers" & vbTab & "4")
-                        Exit Select
                     Case 3
                         streamWriter.WriteLine("snd_surround_speakers" & vbTab & "5")
-                        Exit Select
                     Case 4
                         streamWriter.WriteLine("snd_surround_speakers" & vbTab & "7")
-                        Exit Select
                     Case Else
                         streamWriter.WriteLine("snd_surround_speakers" & vbTab & "2")
-                        Exit Select
                 End Select
             End If
             If (Build.ChangeSoundQuality And preset.ChangeEnableSoundQuality) Then
@@ -156,19 +150,15 @@ Public Class GameConfigFile
                     Case 0
                         streamWriter.WriteLine("snd_pitchquality" & vbTab & "0")
                         streamWriter.WriteLine("dsp_slow_cpu" & vbTab & vbTab & "1")
-                        Exit Select
                     Case 1
                         streamWriter.WriteLine("snd_pitchquality" & vbTab & "0")
                         streamWriter.WriteLine("dsp_slow_cpu" & vbTab & vbTab & "0")
-                        Exit Select
                     Case 2
                         streamWriter.WriteLine("snd_pitchquality" & vbTab & "1")
                         streamWriter.WriteLine("dsp_slow_cpu" & vbTab & vbTab & "0")
-                        Exit Select
                     Case Else
                         streamWriter.WriteLine("snd_pitchquality" & vbTab & "0")
                         streamWriter.WriteLine("dsp_slow_cpu" & vbTab & vbTab & "1")
-                        Exit Select
                 End Select
             End If
             If (Build.ChangeCaptioning And preset.ChangeEnableCaptioning) Then
@@ -178,19 +168,15 @@ Public Class GameConfigFile
                     Case 0
                         streamWriter.WriteLine("cc_subtitles" & vbTab & vbTab & "0")
                         streamWriter.WriteLine("closecaption" & vbTab & vbTab & "0")
-                        Exit Select
                     Case 1
                         streamWriter.WriteLine("cc_subtitles" & vbTab & vbTab & "0")
                         streamWriter.WriteLine("closecaption" & vbTab & vbTab & "1")
-                        Exit Select
                     Case 2
                         streamWriter.WriteLine("cc_subtitles" & vbTab & vbTab & "1")
                         streamWriter.WriteLine("closecaption" & vbTab & vbTab & "1")
-                        Exit Select
                     Case Else
                         streamWriter.WriteLine("cc_subtitles" & vbTab & vbTab & "0")
                         streamWriter.WriteLine("closecaption" & vbTab & vbTab & "0")
-                        Exit Select
                 End Select
             End If
             streamWriter.WriteLine("")
@@ -215,50 +201,45 @@ Public Class GameConfigFile
                 streamWriter.WriteLine("jpeg_quality" & vbTab & vbTab & preset.ChangeJpegQuality.ToString)
             End If
             If (Build.ChangeShowFPS And preset.ChangeEnableShowFPS) Then
-                Dim changeShowFPS As Boolean = preset.ChangeShowFPS
-                If Not changeShowFPS Then
+                If Not preset.ChangeShowFPS Then
                     streamWriter.WriteLine("cl_showfps" & vbTab & vbTab & "0")
-                ElseIf changeShowFPS = True Then
+                ElseIf preset.ChangeShowFPS = True Then
                     streamWriter.WriteLine("cl_showfps" & vbTab & vbTab & "1")
                 Else
                     streamWriter.WriteLine("cl_showfps" & vbTab & vbTab & "0")
                 End If
             End If
             If (Build.ChangeMouseFilter And preset.ChangeEnableMouseFilter) Then
-                Dim changeMouseFilter As Boolean = preset.ChangeMouseFilter
-                If Not changeMouseFilter Then
+                If Not preset.ChangeMouseFilter Then
                     streamWriter.WriteLine("m_filter" & vbTab & vbTab & "0")
-                ElseIf changeMouseFilter = True Then
+                ElseIf preset.ChangeMouseFilter = True Then
                     streamWriter.WriteLine("m_filter" & vbTab & vbTab & "1")
                 Else
                     streamWriter.WriteLine("m_filter" & vbTab & vbTab & "0")
                 End If
             End If
             If (Build.ChangeWeaponSwitch And preset.ChangeEnableWeaponSwitch) Then
-                Dim changeWeaponSwitch As Boolean = preset.ChangeWeaponSwitch
-                If Not changeWeaponSwitch Then
+                If Not preset.ChangeWeaponSwitch Then
                     streamWriter.WriteLine("hud_fastswitch" & vbTab & vbTab & "0")
-                ElseIf changeWeaponSwitch = True Then
+                ElseIf preset.ChangeWeaponSwitch = True Then
                     streamWriter.WriteLine("hud_fastswitch" & vbTab & vbTab & "1")
                 Else
                     streamWriter.WriteLine("hud_fastswitch" & vbTab & vbTab & "0")
                 End If
             End If
             If (Build.ChangeQuickInfo And preset.ChangeEnableQuickInfo) Then
-                Dim changeQuickInfo As Boolean = preset.ChangeQuickInfo
-                If Not changeQuickInfo Then
+                If Not preset.ChangeQuickInfo Then
                     streamWriter.WriteLine("hud_quickinfo" & vbTab & vbTab & "0")
-                ElseIf changeQuickInfo = True Then
+                ElseIf preset.ChangeQuickInfo = True Then
                     streamWriter.WriteLine("hud_quickinfo" & vbTab & vbTab & "1")
                 Else
                     streamWriter.WriteLine("hud_quickinfo" & vbTab & vbTab & "1")
                 End If
             End If
             If (Build.ChangeCheats And preset.ChangeEnableCheats) Then
-                Dim changeCheats As Boolean = preset.ChangeCheats
-                If Not changeCheats Then
+                If Not preset.ChangeCheats Then
                     streamWriter.WriteLine("sv_cheats" & vbTab & vbTab & "0")
-                ElseIf changeCheats = True Then
+                ElseIf preset.ChangeCheats = True Then
                     streamWriter.WriteLine("sv_cheats" & vbTab & vbTab & "1")
                 Else
                     streamWriter.WriteLine("sv_cheats" & vbTab & vbTab & "0")
@@ -270,23 +251,18 @@ Public Class GameConfigFile
                 Select Case preset.ChangeDifficulty
                     Case 0
                         streamWriter.WriteLine("skill" & vbTab & vbTab & vbTab & "1")
-                        Exit Select
                     Case 1
                         streamWriter.WriteLine("skill" & vbTab & vbTab & vbTab & "2")
-                        Exit Select
                     Case 2
                         streamWriter.WriteLine("skill" & vbTab & vbTab & vbTab & "3")
-                        Exit Select
                     Case Else
                         streamWriter.WriteLine("skill" & vbTab & vbTab & vbTab & "1")
-                        Exit Select
                 End Select
             End If
             If (Build.ChangeConsole And preset.ChangeEnableConsole) Then
-                Dim changeConsole As Boolean = preset.ChangeConsole
-                If Not changeConsole Then
+                If Not preset.ChangeConsole Then
                     streamWriter.WriteLine("con_enable" & vbTab & vbTab & "0")
-                ElseIf changeConsole = True Then
+                ElseIf preset.ChangeConsole = True Then
                     streamWriter.WriteLine("con_enable" & vbTab & vbTab & "1")
                 Else
                     streamWriter.WriteLine("con_enable" & vbTab & vbTab & "0")
@@ -297,9 +273,8 @@ Public Class GameConfigFile
                 streamWriter.WriteLine("bind " & Chr(34) & preset.ChangeConsoleKey & Chr(34) & vbTab & vbTab & Chr(34) & "toggleconsole" & Chr(34))
             End If
             If (Build.ChangeBackground And preset.ChangeEnableBackground) Then
-                Dim changeBackground As Boolean = preset.ChangeBackground
                 ' Only True writes anything. False adds no line to undo hideconsole.
-                If changeBackground = True Then
+                If preset.ChangeBackground = True Then
                     streamWriter.WriteLine("hideconsole")
                 End If
             End If
@@ -320,11 +295,10 @@ Public Class GameConfigFile
                     streamWriter.WriteLine("password" & vbTab & vbTab & Chr(34) & preset.ChangePassword & Chr(34))
                 End If
                 If (Build.ChangeVoiceEnable And preset.ChangeEnableVoiceEnable) Then
-                    Dim changeVoiceEnable As Boolean = preset.ChangeVoiceEnable
-                    If Not changeVoiceEnable Then
+                    If Not preset.ChangeVoiceEnable Then
                         streamWriter.WriteLine("voice_modenable" & vbTab & vbTab & "0")
                         streamWriter.WriteLine("voice_enable" & vbTab & vbTab & "0")
-                    ElseIf changeVoiceEnable = True Then
+                    ElseIf preset.ChangeVoiceEnable = True Then
                         streamWriter.WriteLine("voice_modenable" & vbTab & vbTab & "1")
                         streamWriter.WriteLine("voice_enable" & vbTab & vbTab & "1")
                     Else
@@ -333,8 +307,8 @@ Public Class GameConfigFile
                     End If
                 End If
                 If (Build.ChangeRecieveVolume And preset.ChangeEnableRecieveVolume) Then
-                    Dim num3 As Double = preset.ChangeRecieveVolume / 10.0
-                    streamWriter.WriteLine("voice_scale" & vbTab & vbTab & num3.ToString.Replace(Thread.CurrentThread.CurrentCulture.NumberFormat.NumberDecimalSeparator, "."))
+                    Dim recieveVolume As Double = preset.ChangeRecieveVolume / 10.0
+                    streamWriter.WriteLine("voice_scale" & vbTab & vbTab & recieveVolume.ToString.Replace(Thread.CurrentThread.CurrentCulture.NumberFormat.NumberDecimalSeparator, "."))
                 End If
                 If (Build.ChangeDownloadFilter And preset.ChangeEnableDownloadFilter) Then
                     ' Index 0 and any unknown index allow all downloads, 1 skips sounds, and 2
@@ -342,45 +316,41 @@ Public Class GameConfigFile
                     Select Case preset.ChangeDownloadFilter
                         Case 0
                             streamWriter.WriteLine("cl_downloadfilter" & vbTab & Chr(34) & "all" & Chr(34))
-                            Exit Select
                         Case 1
                             streamWriter.WriteLine("cl_downloadfilter" & vbTab & Chr(34) & "nosounds" & Chr(34))
-                            Exit Select
                         Case 2
                             streamWriter.WriteLine("cl_downloadfilter" & vbTab & Chr(34) & "none" & Chr(34))
-                            Exit Select
                         Case Else
                             streamWriter.WriteLine("cl_downloadfilter" & vbTab & Chr(34) & "all" & Chr(34))
-                            Exit Select
                     End Select
                 End If
                 ' The spray uses only the preset's enable flag, with no Build check.
                 If (Not preset.ChangeSpray.Equals("") And preset.ChangeEnableSpray) Then
-                    Dim array As String() = preset.ChangeSpray.Split(New Char() {"\"c, "/"c})
-                    ' Keeps the file name after the last backslash or slash. text2 swaps "vtf"
-                    ' for "vmt", e.g. "tag.vtf" becomes "tag.vmt".
-                    Dim text As String = array(array.Length - 1)
-                    Dim text2 As String = text.Replace("vtf", "vmt")
+                    Dim sprayParts As String() = preset.ChangeSpray.Split(New Char() {"\"c, "/"c})
+                    ' Keeps the file name after the last backslash or slash. sprayMaterial swaps
+                    ' "vtf" for "vmt", e.g. "tag.vtf" becomes "tag.vmt".
+                    Dim sprayFile As String = sprayParts(sprayParts.Length - 1)
+                    Dim sprayMaterial As String = sprayFile.Replace("vtf", "vmt")
                     ' Files are copied only when the source path does not contain the game
                     ' folder name and the file exists. cl_logofile below is written either
                     ' way.
                     If Not preset.ChangeSpray.Contains(Game.ChangeFolder) AndAlso File.Exists(preset.ChangeSpray) Then
-                        Directory.CreateDirectory(str & "\materials\VGUI\logos\UI\")
-                        Dim text3 As String = preset.ChangeSpray.Replace("vtf", "vmt")
+                        Directory.CreateDirectory(gamePath & "\materials\VGUI\logos\UI\")
+                        Dim sprayMaterialPath As String = preset.ChangeSpray.Replace("vtf", "vmt")
                         ' The UI variant of the .vmt is looked for beside the source, under
                         ' logos\UI\. It is copied into the game's logos\UI folder.
-                        Dim path As String = text3.Replace("logos\", "logos\UI\")
-                        File.Copy(preset.ChangeSpray, (str & "\materials\VGUI\logos\" & text), True)
-                        If File.Exists(text3) Then
-                            File.Copy(text3, (str & "\materials\VGUI\logos\" & text2), True)
+                        Dim uiMaterialPath As String = sprayMaterialPath.Replace("logos\", "logos\UI\")
+                        File.Copy(preset.ChangeSpray, (gamePath & "\materials\VGUI\logos\" & sprayFile), True)
+                        If File.Exists(sprayMaterialPath) Then
+                            File.Copy(sprayMaterialPath, (gamePath & "\materials\VGUI\logos\" & sprayMaterial), True)
                         End If
-                        If File.Exists(path) Then
-                            File.Copy(path, (str & "\materials\VGUI\logos\UI\" & text2), True)
+                        If File.Exists(uiMaterialPath) Then
+                            File.Copy(uiMaterialPath, (gamePath & "\materials\VGUI\logos\UI\" & sprayMaterial), True)
                         End If
                     End If
                     ' Game paths use forward slashes and start at the game folder, unlike the
                     ' Windows source path.
-                    streamWriter.WriteLine("cl_logofile" & vbTab & vbTab & Chr(34) & "materials/vgui/logos/" & text & Chr(34))
+                    streamWriter.WriteLine("cl_logofile" & vbTab & vbTab & Chr(34) & "materials/vgui/logos/" & sprayFile & Chr(34))
                 End If
                 If (Build.ChangeUpdateRate And preset.ChangeEnableUpdateRate) Then
                     streamWriter.WriteLine("cl_updaterate" & vbTab & vbTab & preset.ChangeUpdateRate.ToString)
@@ -405,7 +375,7 @@ Public Class GameConfigFile
             ' executed.
             If (Not preset.ChangeCustomConfig.Equals("") And preset.ChangeEnableCustomConfig) Then
                 If File.Exists(preset.ChangeCustomConfig) Then
-                    File.Copy(preset.ChangeCustomConfig, str & "\cfg\" & "\sauce_custom.cfg", True)
+                    File.Copy(preset.ChangeCustomConfig, gamePath & "\cfg\" & "\sauce_custom.cfg", True)
                     streamWriter.WriteLine("")
                     streamWriter.WriteLine("exec sauce_custom.cfg")
                 End If
@@ -413,39 +383,39 @@ Public Class GameConfigFile
             ' sauce.cfg is closed before autoexec.cfg is touched.
             streamWriter.Close()
             streamWriter.Dispose()
-            If File.Exists(str & "\cfg\autoexec.cfg") Then
-                Dim streamReader2 As StreamReader = New StreamReader(str & "\cfg\autoexec.cfg")
+            If File.Exists(gamePath & "\cfg\autoexec.cfg") Then
+                Dim streamReader As StreamReader = New StreamReader(gamePath & "\cfg\autoexec.cfg")
                 ' Any occurrence of the text counts, so reruns never add a second exec line.
-                Dim flag3 As Boolean = streamReader2.ReadToEnd.Contains("exec sauce.cfg")
-                streamReader2.Close()
-                If Not flag3 Then
+                Dim execFound As Boolean = streamReader.ReadToEnd.Contains("exec sauce.cfg")
+                streamReader.Close()
+                If Not execFound Then
                     ' Append mode keeps the user's autoexec.cfg and adds the exec line at its
                     ' end. RemoveSauceFiles strips only that text later.
-                    Dim streamWriter2 As StreamWriter = New StreamWriter(str & "\cfg\autoexec.cfg", True)
-                    streamWriter2.WriteLine("")
-                    streamWriter2.WriteLine("exec sauce.cfg")
-                    streamWriter2.Close()
-                    streamWriter2.Dispose()
+                    Dim autoexecWriter As StreamWriter = New StreamWriter(gamePath & "\cfg\autoexec.cfg", True)
+                    autoexecWriter.WriteLine("")
+                    autoexecWriter.WriteLine("exec sauce.cfg")
+                    autoexecWriter.Close()
+                    autoexecWriter.Dispose()
                 End If
             Else
                 ' A new autoexec.cfg is made only when none exists. RemoveSauceFiles later
                 ' removes its exec line but leaves the file and its header in place.
-                Dim streamWriter3 As StreamWriter = New StreamWriter(str & "\cfg\autoexec.cfg", False)
-                streamWriter3.WriteLine("echo")
-                streamWriter3.WriteLine("echo" & vbTab & vbTab & vbTab & "!..AutoExec.cfg generated by Source Sauce. Created by Pim Voorbeeld..!")
-                streamWriter3.WriteLine("echo")
-                streamWriter3.WriteLine("")
-                streamWriter3.WriteLine("")
-                streamWriter3.WriteLine("")
-                streamWriter3.WriteLine("exec sauce.cfg")
-                streamWriter3.Close()
-                streamWriter3.Dispose()
+                Dim autoexecWriter As StreamWriter = New StreamWriter(gamePath & "\cfg\autoexec.cfg", False)
+                autoexecWriter.WriteLine("echo")
+                autoexecWriter.WriteLine("echo" & vbTab & vbTab & vbTab & "!..AutoExec.cfg generated by Source Sauce. Created by Pim Voorbeeld..!")
+                autoexecWriter.WriteLine("echo")
+                autoexecWriter.WriteLine("")
+                autoexecWriter.WriteLine("")
+                autoexecWriter.WriteLine("")
+                autoexecWriter.WriteLine("exec sauce.cfg")
+                autoexecWriter.Close()
+                autoexecWriter.Dispose()
             End If
         Catch ex As Exception
             ' Closes sauce.cfg when a later step, such as a file copy, throws before it is closed.
             If streamWriter IsNot Nothing Then streamWriter.Close()
-            flag2 = False
+            result = False
         End Try
-        Return flag2
+        Return result
     End Function
 End Class
