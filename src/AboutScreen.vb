@@ -20,7 +20,7 @@ Public Class AboutScreen
         DialogResult = Windows.Forms.DialogResult.OK
     End Sub
 
-    Private Sub LBL_AboutLink_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LLBL_Website.LinkClicked
+    Private Sub LLBL_Website_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LLBL_Website.LinkClicked
         Process.Start(website)
     End Sub
 

@@ -116,13 +116,13 @@ Public Class Config
         Dim gc As ArrayList = gcr.CheckGraphicsCard
 
         ' If there is only 1 card found, use that, otherwise ask for the right one
-        If CInt(CType(gc(0), ArrayList).Count) = 1 Then
+        If CType(gc(0), ArrayList).Count = 1 Then
             deviceid = CInt(CType(gc(0), ArrayList)(0))
             vendorid = CInt(CType(gc(1), ArrayList)(0))
             WriteValueToFile("DeviceID", CStr(deviceid))
             WriteValueToFile("VendorID", CStr(vendorid))
 
-        ElseIf CInt(CType(gc(0), ArrayList).Count) > 1 Then
+        ElseIf CType(gc(0), ArrayList).Count > 1 Then
             Dim gcs As New GraphicsCardScreen(CType(gc(2), ArrayList))
             Dim result As Integer = gcs.ShowDialog()
             If result = DialogResult.OK Then

@@ -374,8 +374,8 @@ Public Class GameConfigReg
 		Dim regKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(Path, False)
 
 		Try
-			For Each DID As String In regKey.GetValueNames
-				If DID = "DeviceID" Then
+			For Each valueName As String In regKey.GetValueNames
+				If valueName = "DeviceID" Then
 					If Not CType(graphicscards(0), ArrayList).Contains(CType(regKey.GetValue("DeviceID", 0.0), String)) Then
 						CType(graphicscards(0), ArrayList).Add(CType(regKey.GetValue("DeviceID", 0.0), String))
 						CType(graphicscards(1), ArrayList).Add(CType(regKey.GetValue("VendorID", 0.0), String))

@@ -143,8 +143,8 @@ Public Class Games
 						Dim check As Boolean = False
 
 						' Is game in database?
-						For Each itemI As Game In gameList
-							If itemI.ChangeFolder = folders(folders.Length - 1) Or folders(folders.Length - 1).Contains("sourcesdk") Then
+						For Each listedGame As Game In gameList
+							If listedGame.ChangeFolder = folders(folders.Length - 1) Or folders(folders.Length - 1).Contains("sourcesdk") Then
 								check = True
 							End If
 						Next

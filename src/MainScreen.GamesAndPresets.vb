@@ -108,15 +108,15 @@ Partial Public Class MainScreen
 
     Private Sub CMS_RightClickMenuSourceBuildHandler(ByVal Sender As Object, ByVal e As System.EventArgs)
 
-        Dim SourceBuildName As Build
+        Dim SourceBuild As Build
         Dim CMenuItem As ToolStripMenuItem = Sender
         Dim ChangedGame As Game = CLB_Games.SelectedItem
-        For Each SourceBuildName In builds.ChangeBuilds
+        For Each SourceBuild In builds.ChangeBuilds
             ' The menu text is rebuilt the same way it was created in
             ' CMS_RightClickMenu_Initialize, and the two formats must stay identical or no build
             ' matches. If two builds give the same text, the last one in the list wins.
-            If CMenuItem.Text = "[" & SourceBuildName.ChangeCode & "] " & SourceBuildName.ChangeName Then
-                ChangedGame.ChangeSourceBuildName = SourceBuildName.ChangeCode
+            If CMenuItem.Text = "[" & SourceBuild.ChangeCode & "] " & SourceBuild.ChangeName Then
+                ChangedGame.ChangeSourceBuildName = SourceBuild.ChangeCode
             End If
         Next
         ' Redraws the list so the entry shows its changed build.
@@ -499,18 +499,14 @@ Partial Public Class MainScreen
                             Dim GamesXML As XmlDocument = New XmlDocument()
                             GamesXML.XmlResolver = Nothing
                             GamesXML.Load(config.GetUpdateSite & "/update/games.xml")
-                            Dim XmlSwap As XmlDocument = New XmlDocument()
-                            XmlSwap = GamesXML
                             ' The relative file name resolves against the current working
                             ' directory, which is why the file dialogs set RestoreDirectory.
-                            XmlSwap.Save("games.xml")
+                            GamesXML.Save("games.xml")
 
                             GamesXML = New XmlDocument()
                             GamesXML.XmlResolver = Nothing
                             GamesXML.Load(config.GetUpdateSite & "/update/builds.xml")
-                            XmlSwap = New XmlDocument()
-                            XmlSwap = GamesXML
-                            XmlSwap.Save("builds.xml")
+                            GamesXML.Save("builds.xml")
 
                             ' The new version number is stored only after both files are saved, so
                             ' a failure part way leaves the old number and the offer comes back on

@@ -1369,7 +1369,7 @@ Public Class Preset
                     Dim presetitem_enable_voiceEnable As Xml.XmlElement = xmlDoc.CreateElement("Enable_VoiceEnable")
                     Dim presetitem_enable_boostMic As Xml.XmlElement = xmlDoc.CreateElement("Enable_BoostMic")
                     Dim presetitem_enable_transmitVolume As Xml.XmlElement = xmlDoc.CreateElement("Enable_TransmitVolume")
-                    Dim presetitem_enable_recieveVolum As Xml.XmlElement = xmlDoc.CreateElement("Enable_RecieveVolume")
+                    Dim presetitem_enable_recieveVolume As Xml.XmlElement = xmlDoc.CreateElement("Enable_RecieveVolume")
                     Dim presetitem_enable_downloadFilter As Xml.XmlElement = xmlDoc.CreateElement("Enable_DownloadFilter")
                     Dim presetitem_enable_spray As Xml.XmlElement = xmlDoc.CreateElement("Enable_Spray")
                     Dim presetitem_enable_updateRate As Xml.XmlElement = xmlDoc.CreateElement("Enable_UpdateRate")
@@ -1472,7 +1472,7 @@ Public Class Preset
                     presetitem_enable_voiceEnable.InnerText = enable_voiceEnable
                     presetitem_enable_boostMic.InnerText = enable_boostMic
                     presetitem_enable_transmitVolume.InnerText = enable_transmitVolume
-                    presetitem_enable_recieveVolum.InnerText = enable_recieveVolume
+                    presetitem_enable_recieveVolume.InnerText = enable_recieveVolume
                     presetitem_enable_downloadFilter.InnerText = enable_downloadFilter
                     presetitem_enable_spray.InnerText = enable_spray
                     presetitem_enable_updateRate.InnerText = enable_updateRate
@@ -1578,7 +1578,7 @@ Public Class Preset
                     presetitem.AppendChild(presetitem_enable_voiceEnable)
                     presetitem.AppendChild(presetitem_enable_boostMic)
                     presetitem.AppendChild(presetitem_enable_transmitVolume)
-                    presetitem.AppendChild(presetitem_enable_recieveVolum)
+                    presetitem.AppendChild(presetitem_enable_recieveVolume)
                     presetitem.AppendChild(presetitem_enable_downloadFilter)
                     presetitem.AppendChild(presetitem_enable_spray)
                     presetitem.AppendChild(presetitem_enable_updateRate)

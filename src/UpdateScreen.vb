@@ -29,16 +29,16 @@ Public Class UpdateScreen
             LBL_Continue.Text = "Updating " & MainScreen.CLB_Games.CheckedItems.Count & " games. Continue?"
         End If
         CB_ProfileSelect.SelectedIndex = CB_ProfileSelect.Items.Add("All Profiles on this computer")
-        For Each Directory As String In System.IO.Directory.GetDirectories(installpath + "\steamapps")
+        For Each folder As String In System.IO.Directory.GetDirectories(installpath + "\steamapps")
             ' Contains tests the folder's own name, so a folder is skipped if its name holds one of
             ' these words.
-            Dim folderName As String = System.IO.Path.GetFileName(Directory)
+            Dim folderName As String = System.IO.Path.GetFileName(folder)
             If folderName.Contains("common") Or folderName.Contains("media") Or folderName.Contains("SourceMods") Or folderName.Contains("sdk") Then
 
             Else
-                Dim name As String() = Directory.Split("\"c, "/"c)
+                Dim folders As String() = folder.Split("\"c, "/"c)
                 ' The profile name is the last path segment in proper case.
-                CB_ProfileSelect.Items.Add(StrConv(name(name.Length - 1), VbStrConv.ProperCase))
+                CB_ProfileSelect.Items.Add(StrConv(folders(folders.Length - 1), VbStrConv.ProperCase))
             End If
         Next
         BTN_Ok.Enabled = True
